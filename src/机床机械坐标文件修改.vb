@@ -1,0 +1,16 @@
+Option Compare Text
+Public Class 机床机械坐标文件修改
+    Private Sub 机床机械坐标文件修改_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        JixiebuchangTableAdapter.Fill(Me.机床机械坐标参考OLEDB12DataSet.jixiebuchang)
+    End Sub
+
+    ''' <summary>
+    ''' Machines added, changed or deleted in the grid are written back to the data file.
+    ''' </summary>
+    Private Sub 保存_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 保存.Click
+        Me.Validate()
+        JixiebuchangBindingSource.EndEdit()
+        JixiebuchangTableAdapter.Update(Me.机床机械坐标参考OLEDB12DataSet.jixiebuchang)
+        MsgBox("机床数据已经保存")
+    End Sub
+End Class
