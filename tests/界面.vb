@@ -92,9 +92,14 @@ Module 界面
                   End Sub)
     End Function
 
-    ''' <summary>Passes the licence check the way tests and tries begin behind it.</summary>
+    ''' <summary>Begins behind the licence check: 主界面 as an activated start leaves it.</summary>
     Public Sub 已激活()
-        运行(Sub() 主.计算.Enabled = True)
+        运行(Sub()
+               主.计算.Enabled = True
+               主.计算未激活.Visible = False
+               主.坐标数.Enabled = True
+               主.坐标数.Text = 10
+           End Sub)
     End Sub
 
     Private Sub 启动()
