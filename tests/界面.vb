@@ -7,6 +7,7 @@ Imports System.Threading
 
 Module 界面
     Private 代理 As Control
+    Private Const 私有 As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Instance
 
     ''' <summary>The working directory of the tests; its folder C: stands in for drive C:.</summary>
     Public ReadOnly 工作目录 As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "工作目录")
@@ -32,8 +33,8 @@ Module 界面
 
     ''' <summary>
     ''' Runs 动作 on the UI thread. Each modal window it opens gets the next answer in turn: a
-    ''' DialogResult for a message box, a path for a file dialog (Nothing cancels it); past the last
-    ''' answer, OK. Returns the texts of the message boxes.
+    ''' DialogResult (a file dialog too may be cancelled so), or a path typed into a file dialog; past
+    ''' the last answer, OK. Returns the texts of the message boxes.
     ''' </summary>
     Public Function 运行(ByVal 动作 As Action, ByVal ParamArray 回答() As Object) As List(Of String)
         启动()
@@ -50,16 +51,15 @@ Module 界面
                             If Not 窗.Modal OrElse Not 已答.Add(窗) Then Continue For
                             Dim 答 As Object = If(序号 < 回答.Length, 回答(序号), DialogResult.OK)
                             序号 += 1
-                            Dim 文本 As FieldInfo = 窗.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
-                            If 文本 IsNot Nothing Then
-                                消息.Add(文本.GetValue(窗))
+                            Dim 文本 As FieldInfo = 窗.GetType().GetField("msgbox_text", 私有)
+                            If 文本 IsNot Nothing Then 消息.Add(文本.GetValue(窗))
+                            If TypeOf 答 Is DialogResult Then
                                 窗.DialogResult = 答
-                            ElseIf 答 Is Nothing Then
-                                窗.DialogResult = DialogResult.Cancel
                             Else
-                                Dim 对话框 As FileDialog = 窗.GetType().GetField("owner", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(窗)
-                                对话框.FileName = 答
-                                窗.DialogResult = DialogResult.OK
+                                ' A file dialog: the path is typed into its file name box and its Open or Save button is clicked.
+                                Dim 对话框 As FileDialog = 窗.GetType().GetField("owner", 私有).GetValue(窗)
+                                GetType(FileDialog).GetField("fileNameComboBox", 私有).GetValue(对话框).Text = 答
+                                GetType(FileDialog).GetField("openSaveButton", 私有).GetValue(对话框).PerformClick()
                             End If
                         Next
                     End Sub
