@@ -10,6 +10,7 @@ Partial Public Class 机床机械坐标参考OLEDB12DataSet
     Public ReadOnly Property jixiebuchang As DataTable
 
     Public Sub New()
+        Me.DataSetName = "机床机械坐标参考OLEDB12DataSet"
         jixiebuchang = New DataTable("jixiebuchang")
         jixiebuchang.Columns.Add("机床名", GetType(String))
         jixiebuchang.Columns.Add("X轴", GetType(Double))
