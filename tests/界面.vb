@@ -70,6 +70,10 @@ Module 界面
                     错误 = ex
                 Finally
                     计时.Dispose()
+                    ' The fonts of the windows closed here are finalized now, while this thread waits:
+                    ' libgdiplus crashes when the finalizer frees a font as this thread makes another.
+                    GC.Collect()
+                    GC.WaitForPendingFinalizers()
                 End Try
             End Sub))
         If 错误 IsNot Nothing Then Throw New Exception(错误.Message, 错误)
@@ -81,15 +85,15 @@ Module 界面
     ''' emptied and its Load runs. Returns the messages of the start.
     ''' </summary>
     Public Function 启动主界面() As List(Of String)
-        Return 运行(Sub()
-                      For Each 窗 As Form In Application.OpenForms.Cast(Of Form).ToArray()
-                          窗.Close()
-                      Next
-                      For Each 表 As ArrayList In {序列1, 角text1, 轴X1, 轴Y1, 轴Z1, 坐标G1}
-                          表.Clear()
-                      Next
-                      主.Show()
-                  End Sub)
+        运行(Sub()
+               For Each 窗 As Form In Application.OpenForms.Cast(Of Form).ToArray()
+                   窗.Close()
+               Next
+               For Each 表 As ArrayList In {序列1, 角text1, 轴X1, 轴Y1, 轴Z1, 坐标G1}
+                   表.Clear()
+               Next
+           End Sub)
+        Return 运行(Sub() 主.Show())
     End Function
 
     ''' <summary>Begins behind the licence check: 主界面 as an activated start leaves it.</summary>
@@ -121,5 +125,7 @@ Module 界面
         线程.IsBackground = True
         线程.Start()
         就绪.WaitOne()
+        ' The UI thread ends before the tests' AppDomain unloads, which would otherwise wait on it.
+        AddHandler AppDomain.CurrentDomain.DomainUnload, Sub() 代理.Invoke(New MethodInvoker(AddressOf Application.ExitThread))
     End Sub
 End Module
