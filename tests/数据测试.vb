@@ -8,7 +8,6 @@ Public Class 数据测试
         已激活()
         运行(Sub()
                主.Button1.PerformClick()
-               Dim 智能 = Global.卧加坐标计算.My.MyProject.Forms.智能计算
                Dim 值 = {"-100", "-360", "-200", "-350", "100", "20", "90", "-40", "30"}
                Dim 框 = {智能.方法1X, 智能.方法1Z, 智能.方法2X, 智能.方法2Z, 智能.方法2长, 智能.方法2销, 智能.方法3角度, 智能.方法3X, 智能.方法3Z}
                For i = 0 To 8
@@ -41,7 +40,6 @@ Public Class 数据测试
                Assert.Equal(12, 轴X1.Count)
                Assert.Equal({"2.5", "330", "-7", "20"}, {轴X1(1).Text, 角text1(11).Text, 轴Z1(11).Text, 坐标G1(11).Text})
                主.Button1.PerformClick()
-               Dim 智能 = Global.卧加坐标计算.My.MyProject.Forms.智能计算
                Assert.Equal({"-100", "-360", "-200", "-350", "100", "20", "90", "-40", "30"},
                             {智能.方法1X.Text, 智能.方法1Z.Text, 智能.方法2X.Text, 智能.方法2Z.Text, 智能.方法2长.Text, 智能.方法2销.Text, 智能.方法3角度.Text, 智能.方法3X.Text, 智能.方法3Z.Text})
                智能.Close()

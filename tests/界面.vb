@@ -24,6 +24,12 @@ Module 界面
         End Get
     End Property
 
+    Public ReadOnly Property 智能 As 智能计算
+        Get
+            Return Global.卧加坐标计算.My.MyProject.Forms.智能计算
+        End Get
+    End Property
+
     ''' <summary>The program's folder, where it writes its NC programs.</summary>
     Public ReadOnly Property 程序目录 As String
         Get

@@ -7,12 +7,6 @@ Public Class 窗口测试
         End Get
     End Property
 
-    Private ReadOnly Property 智能 As 智能计算
-        Get
-            Return Global.卧加坐标计算.My.MyProject.Forms.智能计算
-        End Get
-    End Property
-
     <Fact>
     Public Sub 内容说明_各按钮打开对应页()
         启动主界面()
