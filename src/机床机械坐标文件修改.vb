@@ -1,7 +1,11 @@
 Option Compare Text
 Public Class 机床机械坐标文件修改
     Private Sub 机床机械坐标文件修改_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Under Mono a grid that shows only its new row answers the first machine filled in by starting
+        ' a new row in the list and then misses the machines after it: it has no new row while filling.
+        机床数据表.AllowUserToAddRows = False
         JixiebuchangTableAdapter.Fill(Me.机床机械坐标参考OLEDB12DataSet.jixiebuchang)
+        机床数据表.AllowUserToAddRows = True
     End Sub
 
     ''' <summary>

@@ -123,10 +123,12 @@ Public Class 数据测试
             启动主界面()
             运行(Sub()
                    主.修改机床数据.PerformClick()
-                   Dim 表 = 修改窗.机床机械坐标参考OLEDB12DataSet.jixiebuchang
-                   Assert.Equal({"卧加A|1.5|-2", "卧加B|-300|12.25"}, 机床表(表))
-                   表.Rows(0)("X轴") = 3.5
-                   表.Rows(1).Delete()
+                   Dim 网格 = 修改窗.机床数据表
+                   Assert.Equal({"卧加A|1.5|-2", "卧加B|-300|12.25", "||"},
+                                网格.Rows.Cast(Of DataGridViewRow).Select(Function(r) String.Join("|", r.Cells.Cast(Of DataGridViewCell).Select(Function(c) c.Value))).ToArray())
+                   网格.Rows(0).Cells(1).Value = 3.5
+                   网格.Rows(1).Selected = True
+                   GetType(DataGridView).GetMethod("ProcessDeleteKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(网格, {Keys.Delete})
                    修改窗.保存.PerformClick()
                    修改窗.Close()
                End Sub)
