@@ -19,7 +19,7 @@ Partial Public Class 主界面
 
         ' Notes can span several lines, but LineInput reads only one, so line breaks are stored as
         ' "@+@" and turned back into breaks when the file is read.
-        PrintLine(1, Replace(备注.Text, vbNewLine, "@+@"))
+        PrintLine(1, Replace(Replace(备注.Text, vbNewLine, "@+@"), vbLf, "@+@"))
         PrintLine(1, X偏移.Text)
         PrintLine(1, Z偏移.Text)
         PrintLine(1, 对刀点补偿.Text)

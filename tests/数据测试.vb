@@ -20,7 +20,7 @@ Public Class 数据测试
                主.Tab1.SelectedIndex = 1
                主.需要个数.Text = "12"
                主.确定个数.PerformClick()
-               主.备注.Text = "第一行" & vbNewLine & "第二行"
+               主.备注.Text = "第一行" & vbLf & "第二行"
                主.Y轴补偿2.Text = "7"
                轴X1(1).Text = "2.5"
                角text1(11).Text = "330"
