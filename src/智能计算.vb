@@ -26,9 +26,9 @@ Public Class 智能计算
             智能计算1X = 方法1X.Text
             智能计算1Z = 方法1Z.Text
         ElseIf sender Is 方法2计算 Then
-            ' The workpiece lies against the pin: its center is the pin center plus half the pin
-            ' diameter plus half its length, whose sign tells the side.
-            写入偏移(CDbl(方法2X.Text) + 方法2销.Text / 2 + 方法2长.Text / 2, 方法2Z.Text, 0)
+            ' The workpiece lies against the pin on the side that the sign of its length tells: its
+            ' center is the pin center plus half the pin diameter and half its length, both on that side.
+            写入偏移(CDbl(方法2X.Text) + Math.Sign(CDbl(方法2长.Text)) * 方法2销.Text / 2 + 方法2长.Text / 2, 方法2Z.Text, 0)
             智能计算2X = 方法2X.Text
             智能计算2Z = 方法2Z.Text
             智能计算2长 = 方法2长.Text

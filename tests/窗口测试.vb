@@ -60,7 +60,7 @@ Public Class 窗口测试
                  智能.方法2销.Text = "20"
                  智能.方法2计算.PerformClick()
              End Sub)
-        Assert.Equal({"-235.0000", "50.0000"}, 偏移())
+        Assert.Equal({"-255.0000", "50.0000"}, 偏移())
     End Sub
 
     <Fact>
