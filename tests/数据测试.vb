@@ -84,17 +84,30 @@ Public Class 数据测试
         Return 表.Rows.Cast(Of DataRow).Select(Function(r) String.Join("|", r.ItemArray)).ToArray()
     End Function
 
+    Private Function 网格表(ByVal 网格 As DataGridView) As String()
+        Return 网格.Rows.Cast(Of DataGridViewRow).Select(Function(r) String.Join("|", r.Cells.Cast(Of DataGridViewCell).Select(Function(c) c.Value))).ToArray()
+    End Function
+
     <Fact>
     Public Sub 机床数据_添加保存后加载并选择()
         Dim 原文 = File.ReadAllBytes(数据文件)
         Try
+            Dim 数据 As New 机床机械坐标参考OLEDB12DataSet
+            数据.jixiebuchang.Rows.Add("卧加A", 1.5, -2)
+            Call New 机床机械坐标参考OLEDB12DataSetTableAdapters.jixiebuchangTableAdapter().Update(数据.jixiebuchang)
             启动主界面()
             Dim 消息 = 运行(Sub()
                               主.修改机床数据.PerformClick()
-                              Assert.Equal(0, 修改窗.机床机械坐标参考OLEDB12DataSet.jixiebuchang.Rows.Count)
-                              修改窗.机床机械坐标参考OLEDB12DataSet.jixiebuchang.Rows.Add("卧加A", 1.5, -2)
-                              修改窗.机床机械坐标参考OLEDB12DataSet.jixiebuchang.Rows.Add("卧加B", -300, 12.25)
+                              Dim 网格 = 修改窗.机床数据表
+                              网格.CurrentCell = 网格.Rows(1).Cells(0)
+                              For Each 值 In {"卧加B", "-300", "12.25", ""}
+                                  网格.BeginEdit(True)
+                                  网格.EditingControl.Text = 值
+                                  GetType(DataGridView).GetMethod("ProcessTabKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(网格, {Keys.Tab})
+                              Next
+                              Assert.Equal({"卧加A|1.5|-2", "卧加B|-300|12.25", "||"}, 网格表(网格))
                               修改窗.保存.PerformClick()
+                              Assert.Equal({"卧加A|1.5|-2", "卧加B|-300|12.25", "||"}, 网格表(网格))
                               修改窗.Close()
                           End Sub)
             Assert.Equal({"机床数据已经保存"}, 消息)
@@ -124,8 +137,7 @@ Public Class 数据测试
             运行(Sub()
                    主.修改机床数据.PerformClick()
                    Dim 网格 = 修改窗.机床数据表
-                   Assert.Equal({"卧加A|1.5|-2", "卧加B|-300|12.25", "||"},
-                                网格.Rows.Cast(Of DataGridViewRow).Select(Function(r) String.Join("|", r.Cells.Cast(Of DataGridViewCell).Select(Function(c) c.Value))).ToArray())
+                   Assert.Equal({"卧加A|1.5|-2", "卧加B|-300|12.25", "||"}, 网格表(网格))
                    网格.Rows(0).Cells(1).Value = 3.5
                    网格.Rows(1).Selected = True
                    GetType(DataGridView).GetMethod("ProcessDeleteKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(网格, {Keys.Delete})
