@@ -10,9 +10,10 @@ Partial Public Class 主界面
     End Function
     Public Function 创建动态组()
         Dim i As Integer
-        ' Starts at row 10, so each list must already hold exactly i entries when row i is added;
-        ' index i then addresses the control just created. Counts of 10 or less add no rows.
-        For i = 10 To 需要个数.Text - 1
+        ' Starts at the first row that does not exist yet, so each list holds exactly i entries when
+        ' row i is added; index i then addresses the control just created. Counts that need no new
+        ' rows add none.
+        For i = 序列1.Count To 需要个数.Text - 1
             Dim a1 As Label = New Label()
             Dim a2 As TextBox = New TextBox()
             Dim a3 As TextBox = New TextBox()

@@ -170,23 +170,26 @@ cuowu:
 
             Catch
                 MsgBox("复合运算时，其中一项里有非法字符")
+                GoTo 还原
             End Try
         End If
 
         If Z偏移.Text = 0 Then
             MsgBox("【项目一】Z偏移 不能为 0 , 将自动更正")
             Z偏移.Text = "0.00001"
-            Exit Sub
+            原Z偏移 = Z偏移.Text
+            GoTo 还原
         End If
         If Val(坐标数.Text) > Val(坐标现个数.Text) Or 坐标数.Text < 0 Then
             MsgBox("【项目5】坐标数 有误")
-            Exit Sub
+            GoTo 还原
         End If
         计算结果.TopMost = True
         计算结果.TopMost = False
         计算结果.Show()
         计算结果.计算.PerformClick()
 
+还原:
         If 复合运算.Checked Then
             '全部再还原成数字了，以便下次运算
             Me.X偏移.Text = 原X偏移

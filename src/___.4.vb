@@ -6,7 +6,7 @@ Partial Public Class 主界面
         保存工具.FileName = 文件名.Text
         保存工具.Filter = "默认保存目录为【坐标数据】请手动创建|*"
         保存工具.InitialDirectory = My.Application.Info.DirectoryPath & "\坐标数据"
-        ' Any error during saving jumps to the end of the sub without a message.
+        ' Any error during saving jumps to the end of the sub, which shows a message and closes file 1.
         On Error GoTo 超级退化
         Dim a As Integer
         Dim r As System.Windows.Forms.DialogResult = 保存工具.ShowDialog()
@@ -84,7 +84,10 @@ Partial Public Class 主界面
         ' Only the part after the last backslash is shown as the file name.
         Dim 解开文件名() As String = Split(保存工具.FileName, "\")
         文件名.Text = (解开文件名(UBound(解开文件名)))
+        Exit Sub
 超级退化:
+        MsgBox("保存的文件有问题")
+        FileClose(1)
     End Sub
 
     Private Sub 读取_Click(sender As Object, e As EventArgs) Handles 读取.Click
@@ -139,11 +142,16 @@ Partial Public Class 主界面
         智能计算3Z = 解开工具(8)
 
         ' This must run before the extension lines are applied, so that 确定个数 has acted on 需要个数
-        ' before entries 10 and up are written.
+        ' before entries 10 and up are written. 确定个数 resets the angles of entries 0 to 3, so the
+        ' file's angles are put back.
         If 坐标现个数.Text > 10 Then
             需要个数.Text = 坐标现个数.Text
             Tab1.SelectedIndex = 1
+            Dim 读到的角度() As String = {角text1(0).text, 角text1(1).text, 角text1(2).text, 角text1(3).text}
             Me.确定个数.PerformClick()
+            For a = 0 To 3
+                角text1(a).text = 读到的角度(a)
+            Next
         End If
         解开工具 = Split(LineInput(1), "|")
         ' Entry a comes from field a-10. With a count of 12, fields 0 and 1 fill entries 10 and

@@ -140,10 +140,11 @@ Public Class 计算结果
         Dim PAI As Double : PAI = 4 * Math.Atan(1)
         ' Any non-numeric field raises a conversion error here or below. That jumps to 出错, which
         ' shows the message and closes the form.
-        A = Val(X0 / Z0)
-        ' Sign of Z0, +1 or -1. Atan alone only covers ±90°, so the radius keeps Z0's sign to
-        ' rebuild points with negative Z0.
-        Dim 乘方 As Single = Math.Abs(Z0) / Z0
+        ' With Z0 = 0, X0 / Z0 is ±infinity and Atan gives ±90°; with X0 = 0 too, A is 0.
+        A = If(X0 = 0, 0, Val(X0 / Z0))
+        ' Sign of Z0, -1 for negative Z0, else +1. Atan alone only covers ±90°, so the radius keeps
+        ' Z0's sign to rebuild points with negative Z0.
+        Dim 乘方 As Single = If(Z0 < 0, -1, 1)
 
         角度 = Format(Math.Atan(A) * 180 / PAI, "###0.000000")
         ' Signed radius. X0=30, Z0=40 gives 角度 36.869898 and Z 50. Z0=-40 gives -36.869898 and
@@ -333,8 +334,8 @@ Public Class 计算结果
         保存工具.FileName = DIY名.Text
         保存工具.Filter = "默认保存目录为【系统名】请手动创建|*"
         保存工具.InitialDirectory = My.Application.Info.DirectoryPath & "\系统名"
-        ' Any error here, such as a missing 系统名 folder, skips straight to the end without a
-        ' message.
+        ' Any error here, such as a missing 系统名 folder, skips to the end, which shows a message
+        ' and closes file 1.
         On Error GoTo 放弃保存系统
         保存返回值 = 保存工具.ShowDialog()
         If 保存返回值 = Windows.Forms.DialogResult.Cancel Then Exit Sub
@@ -354,7 +355,10 @@ Public Class 计算结果
         保存后变量 = Split(保存工具.FileName, "\")
         ' Shows only the file name, the last segment of the chosen path.
         DIY名.Text = 保存后变量(UBound(保存后变量))
+        Exit Sub
 放弃保存系统:
+        MsgBox("保存的文件有问题")
+        FileClose(1)
 
 
     End Sub
@@ -402,7 +406,7 @@ Public Class 计算结果
     Private Sub 打印_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 打印.Click
         Dim 实例化 As New System.Drawing.Printing.PageSettings
         ' The image printed later is whatever this key press leaves on the clipboard.
-        SendKeys.SendWait("%+{PRTSC}") '截屏并放到系统的剪切板
+        SendKeys.SendWait("%{PRTSC}") '截屏并放到系统的剪切板
         PictureBox2.Image = Clipboard.GetImage '图片放到框
         Try
             打印设置.PageSettings = 实例化
@@ -420,6 +424,7 @@ Public Class 计算结果
             Dim DialogResult As DialogResult
             DialogResult = PrintDialog1.ShowDialog()      '显示“打印”对话框
             If DialogResult = Windows.Forms.DialogResult.Cancel Then Exit Sub
+            RemoveHandler PrintDocument1.PrintPage, AddressOf PrintGraphics
             AddHandler PrintDocument1.PrintPage, AddressOf PrintGraphics 'Show graphics on page
             PrintDocument1.Print()           '打印
         Catch ex As Exception

@@ -58,6 +58,11 @@ Public Class 主界面测试
                Assert.Equal(12, 轴X1.Count)
                Assert.Equal({"12", "12"}, {主.坐标现个数.Text, 主.坐标数.Text})
                Assert.Equal({"11", "12"}, {序列1(10).Text, 坐标G1(11).Text})
+               主.需要个数.Text = "15"
+               主.确定个数.PerformClick()
+               Assert.Equal(15, 轴X1.Count)
+               Assert.Equal({"15", "15"}, {序列1(14).Text, 坐标G1(14).Text})
+               Assert.True(轴X1(14).Top > 轴X1(13).Top)
            End Sub)
         启动主界面()
         已激活()

@@ -23,6 +23,7 @@ Public Class 数据测试
                主.备注.Text = "第一行" & vbLf & "第二行"
                主.Y轴补偿2.Text = "7"
                轴X1(1).Text = "2.5"
+               角text1(1).Text = "45"
                角text1(11).Text = "330"
                轴Z1(11).Text = "-7"
                坐标G1(11).Text = "20"
@@ -38,12 +39,27 @@ Public Class 数据测试
                Assert.Equal("第一行" & vbNewLine & "第二行", 主.备注.Text)
                Assert.Equal({"30.0000", "40.0000", "7", "12", "数据12"}, {主.X偏移.Text, 主.Z偏移.Text, 主.Y轴补偿2.Text, 主.坐标现个数.Text, 主.文件名.Text})
                Assert.Equal(12, 轴X1.Count)
-               Assert.Equal({"2.5", "330", "-7", "20"}, {轴X1(1).Text, 角text1(11).Text, 轴Z1(11).Text, 坐标G1(11).Text})
+               Assert.Equal({"2.5", "45", "330", "-7", "20"}, {轴X1(1).Text, 角text1(1).Text, 角text1(11).Text, 轴Z1(11).Text, 坐标G1(11).Text})
                主.Button1.PerformClick()
                Assert.Equal({"-100", "-360", "-200", "-350", "100", "20", "90", "-40", "30"},
                             {智能.方法1X.Text, 智能.方法1Z.Text, 智能.方法2X.Text, 智能.方法2Z.Text, 智能.方法2长.Text, 智能.方法2销.Text, 智能.方法3角度.Text, 智能.方法3X.Text, 智能.方法3Z.Text})
                智能.Close()
            End Sub)
+    End Sub
+
+    ''' <summary>A file whose count is damaged leaves 坐标现个数 non-numeric; 保存 then fails after it opened file 1.</summary>
+    <Fact>
+    Public Sub 保存_出错时提示并关闭文件()
+        Dim 文件 = Path.Combine(工作目录, "数据10")
+        Dim 坏文件 = Path.Combine(工作目录, "数据坏")
+        启动主界面()
+        已激活()
+        运行(Sub() 主.保存.PerformClick(), 文件)
+        File.WriteAllLines(坏文件, File.ReadAllLines(文件).Select(Function(l) If(l.StartsWith("10|10|"), "10|x|", l)))
+        Assert.Equal({"打开的文件有问题"}, 运行(Sub() 主.读取.PerformClick(), 坏文件))
+        Assert.Equal({"保存的文件有问题"}, 运行(Sub() 主.保存.PerformClick(), Path.Combine(工作目录, "数据存")))
+        Assert.Empty(运行(Sub() 主.读取.PerformClick(), 文件))
+        运行(Sub() Assert.Equal("10", 主.坐标现个数.Text))
     End Sub
 
     <Fact>

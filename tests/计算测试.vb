@@ -75,6 +75,14 @@ Public Class 计算测试
                Assert.Equal("40.0000", 结果.轴Z2(0).Text)
                Assert.False(结果.Button1.Enabled Or 结果.Button2.Enabled Or 结果.Button3.Enabled Or 结果.Button4.Enabled Or 结果.Button5.Enabled)
                结果.关闭.PerformClick()
+               ' Z偏移 0 is not corrected on this path: the point lies on the X axis, or at the center.
+               主.Z偏移.Text = "0"
+               For Each X In {"30", "0"}
+                   主.X偏移.Text = X
+                   主.计算未激活.PerformClick()
+                   Assert.Equal({X & ".0000", "0.0000"}, {结果.轴X2(0).Text, 结果.轴Z2(0).Text})
+                   结果.关闭.PerformClick()
+               Next
            End Sub)
     End Sub
 End Class
