@@ -92,7 +92,7 @@ Partial Class 主界面
         Me.框6 = New System.Windows.Forms.Panel()
         Me.GroupBox1 = New System.Windows.Forms.GroupBox()
         Me.Button5 = New System.Windows.Forms.Button()
-        Me.Text3333 = New System.Windows.Forms.TextBox()
+        Me.安装日期 = New System.Windows.Forms.TextBox()
         Me.Z向同1 = New System.Windows.Forms.Button()
         Me.Y向同1 = New System.Windows.Forms.Button()
         Me.X向同1 = New System.Windows.Forms.Button()
@@ -1007,7 +1007,7 @@ Partial Class 主界面
         'GroupBox1
         '
         Me.GroupBox1.Controls.Add(Me.Button5)
-        Me.GroupBox1.Controls.Add(Me.Text3333)
+        Me.GroupBox1.Controls.Add(Me.安装日期)
         Me.GroupBox1.Location = New System.Drawing.Point(169, 81)
         Me.GroupBox1.Name = "GroupBox1"
         Me.GroupBox1.Size = New System.Drawing.Size(176, 116)
@@ -1025,12 +1025,12 @@ Partial Class 主界面
         Me.Button5.Text = "Button5"
         Me.Button5.UseVisualStyleBackColor = True
         '
-        'Text3333
+        '安装日期
         '
-        Me.Text3333.Location = New System.Drawing.Point(49, 77)
-        Me.Text3333.Name = "Text3333"
-        Me.Text3333.Size = New System.Drawing.Size(90, 21)
-        Me.Text3333.TabIndex = 0
+        Me.安装日期.Location = New System.Drawing.Point(49, 77)
+        Me.安装日期.Name = "安装日期"
+        Me.安装日期.Size = New System.Drawing.Size(90, 21)
+        Me.安装日期.TabIndex = 0
         '
         'Z向同1
         '

@@ -7,7 +7,7 @@ Partial Public Class 主界面
         保存工具.Filter = "默认保存目录为【坐标数据】请手动创建|*"
         保存工具.InitialDirectory = My.Application.Info.DirectoryPath & "\坐标数据"
         ' Any error during saving jumps to the end of the sub, which shows a message and closes file 1.
-        On Error GoTo 超级退化
+        On Error GoTo 有错误
         Dim a As Integer
         Dim r As System.Windows.Forms.DialogResult = 保存工具.ShowDialog()
         If r = Windows.Forms.DialogResult.Cancel Then
@@ -46,24 +46,24 @@ Partial Public Class 主界面
         ' Entries from index 10 up are saved as five "|"-joined lines. For example, a count of 12
         ' gives lines like "a10|a11|".
         If 坐标现个数.Text > 10 Then
-            Dim 智能计算1角度 As String = Nothing
-            Dim 智能计算1Y As String = Nothing
-            Dim 智能计算1轴X As String = Nothing
-            Dim 智能计算1轴Y As String = Nothing
-            Dim 智能计算1轴Z As String = Nothing
+            Dim 扩展角度 As String = Nothing
+            Dim 扩展坐标G As String = Nothing
+            Dim 扩展轴X As String = Nothing
+            Dim 扩展轴Y As String = Nothing
+            Dim 扩展轴Z As String = Nothing
             For a = 10 To 坐标现个数.Text - 1
-                智能计算1角度 = 智能计算1角度 + 角text1(a).text + "|"
-                智能计算1轴X = 智能计算1轴X + 轴X1(a).text + "|"
-                智能计算1轴Y = 智能计算1轴Y + 轴Y1(a).text + "|"
-                智能计算1轴Z = 智能计算1轴Z + 轴Z1(a).text + "|"
-                智能计算1Y = 智能计算1Y + 坐标G1(a).text + "|"
+                扩展角度 = 扩展角度 + 角text1(a).text + "|"
+                扩展轴X = 扩展轴X + 轴X1(a).text + "|"
+                扩展轴Y = 扩展轴Y + 轴Y1(a).text + "|"
+                扩展轴Z = 扩展轴Z + 轴Z1(a).text + "|"
+                扩展坐标G = 扩展坐标G + 坐标G1(a).text + "|"
             Next
 
-            PrintLine(1, 智能计算1角度)
-            PrintLine(1, 智能计算1轴X)
-            PrintLine(1, 智能计算1轴Y)
-            PrintLine(1, 智能计算1轴Z)
-            PrintLine(1, 智能计算1Y)
+            PrintLine(1, 扩展角度)
+            PrintLine(1, 扩展轴X)
+            PrintLine(1, 扩展轴Y)
+            PrintLine(1, 扩展轴Z)
+            PrintLine(1, 扩展坐标G)
 
         Else
             ' Placeholder lines keep the file layout fixed, so the reader always finds five
@@ -85,7 +85,7 @@ Partial Public Class 主界面
         Dim 解开文件名() As String = Split(保存工具.FileName, "\")
         文件名.Text = (解开文件名(UBound(解开文件名)))
         Exit Sub
-超级退化:
+有错误:
         MsgBox("保存的文件有问题")
         FileClose(1)
     End Sub
@@ -99,7 +99,7 @@ Partial Public Class 主界面
         打开工具.Filter = "文件|*"
         打开工具.InitialDirectory = My.Application.Info.DirectoryPath & "\坐标数据"
 
-        On Error GoTo 超级退化
+        On Error GoTo 失效
         Dim r As System.Windows.Forms.DialogResult = 打开工具.ShowDialog()
         If r = Windows.Forms.DialogResult.Cancel Then
             Exit Sub
@@ -197,7 +197,7 @@ Partial Public Class 主界面
 有错误:
         MsgBox("打开的文件有问题")
         FileClose(1)
-超级退化:
+失效:
     End Sub
 
     ''' <summary>

@@ -14,63 +14,63 @@ Partial Public Class 主界面
         ' row i is added; index i then addresses the control just created. Counts that need no new
         ' rows add none.
         For i = 序列1.Count To 需要个数.Text - 1
-            Dim a1 As Label = New Label()
-            Dim a2 As TextBox = New TextBox()
-            Dim a3 As TextBox = New TextBox()
-            Dim a4 As TextBox = New TextBox()
-            Dim a5 As TextBox = New TextBox()
-            Dim a6 As TextBox = New TextBox()
-            框6.Controls.Add(a1)
-            序列1.Add(a1)
+            Dim lab As Label = New Label()
+            Dim 角text As TextBox = New TextBox()
+            Dim 轴X As TextBox = New TextBox()
+            Dim 轴Y As TextBox = New TextBox()
+            Dim 轴Z As TextBox = New TextBox()
+            Dim 坐标G As TextBox = New TextBox()
+            框6.Controls.Add(lab)
+            序列1.Add(lab)
             序列1(i).Font = New Font("宋体", 13)
             序列1(i).top = i * (序列1(i).height + 8) + 31
             序列1(i).left = -1
             序列1(i).autosize = True
             序列1(i).text = 1 + i.ToString
-            框6.Controls.Add(a2)
-            角text1.Add(a2)
+            框6.Controls.Add(角text)
+            角text1.Add(角text)
             角text1(i).Font = New Font("宋体", 13)
             角text1(i).width = 70
             角text1(i).textalign = HorizontalAlignment.Center
             角text1(i).top = i * (角text1(i).height + 4) + 30
             角text1(i).left = 25
-            a2.TabIndex = 17 + i
+            角text.TabIndex = 17 + i
             角text1(i).text = "" & i.ToString()
-            框6.Controls.Add(a3)
-            轴X1.Add(a3)
+            框6.Controls.Add(轴X)
+            轴X1.Add(轴X)
             轴X1(i).Font = New Font("宋体", 13)
             轴X1(i).width = 90
             轴X1(i).textalign = HorizontalAlignment.Center
             轴X1(i).top = i * (轴X1(i).height + 4) + 30
             轴X1(i).left = 110
-            a3.TabIndex = 27 + i
+            轴X.TabIndex = 27 + i
             轴X1(i).text = "0"
-            框6.Controls.Add(a4)
-            轴Y1.Add(a4)
+            框6.Controls.Add(轴Y)
+            轴Y1.Add(轴Y)
             轴Y1(i).Font = New Font("宋体", 13)
             轴Y1(i).width = 90
             轴Y1(i).textalign = HorizontalAlignment.Center
             轴Y1(i).top = i * (轴Y1(i).height + 4) + 30
             轴Y1(i).left = 220
-            a4.TabIndex = 37 + i
+            轴Y.TabIndex = 37 + i
             轴Y1(i).text = "0"
-            框6.Controls.Add(a5)
-            轴Z1.Add(a5)
+            框6.Controls.Add(轴Z)
+            轴Z1.Add(轴Z)
             轴Z1(i).Font = New Font("宋体", 13)
             轴Z1(i).width = 90
             轴Z1(i).textalign = HorizontalAlignment.Center
             轴Z1(i).top = i * (轴Z1(i).height + 4) + 30
             轴Z1(i).left = 330
-            a5.TabIndex = 47 + i
+            轴Z.TabIndex = 47 + i
             轴Z1(i).text = "0"
-            框6.Controls.Add(a6)
-            坐标G1.Add(a6)
+            框6.Controls.Add(坐标G)
+            坐标G1.Add(坐标G)
             坐标G1(i).Font = New Font("宋体", 13)
             坐标G1(i).width = 40
             坐标G1(i).textalign = HorizontalAlignment.Center
             坐标G1(i).top = i * (坐标G1(i).height + 4) + 30
             坐标G1(i).left = 432
-            a6.TabIndex = 57 + i
+            坐标G.TabIndex = 57 + i
             坐标G1(i).text = 1 + i.ToString()
         Next
         角text1(0).text = "0"
@@ -173,7 +173,7 @@ Partial Public Class 主界面
     End Sub
 
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
-        Text3333.Text = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Microsoft\Windows NT\CurrentVersion", "InstallDate", String.Empty)
+        安装日期.Text = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Microsoft\Windows NT\CurrentVersion", "InstallDate", String.Empty)
     End Sub
     Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
         内容说明.Show()

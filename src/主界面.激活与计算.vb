@@ -285,7 +285,7 @@ cuowu:
         激活窗.Show()
     End Sub
 
-    Private Sub ComboBox2_SelectedIndexChanged(sender As Object, e As EventArgs) Handles 机床数据组.SelectedIndexChanged
+    Private Sub 机床数据组_SelectedIndexChanged(sender As Object, e As EventArgs) Handles 机床数据组.SelectedIndexChanged
     End Sub
 
     Private Sub Button6_Click(sender As Object, e As EventArgs) Handles Button6.Click

@@ -53,6 +53,6 @@ Partial Class 主界面
     Friend WithEvents 规律确定 As System.Windows.Forms.Button
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
     Friend WithEvents Button5 As System.Windows.Forms.Button
-    Friend WithEvents Text3333 As System.Windows.Forms.TextBox
+    Friend WithEvents 安装日期 As System.Windows.Forms.TextBox
     Public WithEvents Button8 As System.Windows.Forms.Button
 End Class

@@ -38,15 +38,15 @@ Public Class 计算结果
         ' Builds one row of controls per coordinate, stacked by index. The first column shows
         ' 1-based row numbers.
         For i = 0 To 主界面.坐标现个数.Text - 1 '现个数也是原来组数
-            Dim angle As New Label
+            Dim lab As New Label
             Dim text主盘 As New TextBox
             Dim textX As New TextBox
             Dim textY As New TextBox
             Dim textZ As New TextBox
             Dim text坐标号 As New TextBox
 
-            框6.Controls.Add(angle)
-            序列2.Add(angle)
+            框6.Controls.Add(lab)
+            序列2.Add(lab)
             序列2(i).Font = New Font("宋体", 13)
             序列2(i).top = i * (序列2(i).height + 8) + 31 '设置步距
 
@@ -54,7 +54,7 @@ Public Class 计算结果
             序列2(i).left = -1
 
             序列2(i).autosize = True '自动调整文字大小
-            angle.TabIndex = i
+            lab.TabIndex = i
             序列2(i).text = 1 + i.ToString
 
 
@@ -144,12 +144,12 @@ Public Class 计算结果
         A = If(X0 = 0, 0, Val(X0 / Z0))
         ' Sign of Z0, -1 for negative Z0, else +1. Atan alone only covers ±90°, so the radius keeps
         ' Z0's sign to rebuild points with negative Z0.
-        Dim 乘方 As Single = If(Z0 < 0, -1, 1)
+        Dim 符号 As Single = If(Z0 < 0, -1, 1)
 
         角度 = Format(Math.Atan(A) * 180 / PAI, "###0.000000")
         ' Signed radius. X0=30, Z0=40 gives 角度 36.869898 and Z 50. Z0=-40 gives -36.869898 and
         ' -50.
-        Z = Format(Math.Sqrt(X0 * X0 + Z0 * Z0) * 乘方, "###0.000000")
+        Z = Format(Math.Sqrt(X0 * X0 + Z0 * Z0) * 符号, "###0.000000")
         For K = 0 To Y
             角text2(K).Text = 角text1(K).text
             ' B and C are the offset point (X0, Z0) rotated by the row's table angle. At angle 0
@@ -163,7 +163,7 @@ Public Class 计算结果
             轴Y2(K).Text = Format(主界面.Y轴补偿2.Text * 1 - 主界面.Y轴补偿1.Text + 轴Y1(K).Text, "###0.0000")
             坐标G2(K).Text = 坐标G1(K).Text
         Next K
-        Text1.Text = 乘方
+        Text1.Text = 符号
 
 
         Text2.Text = 角度
@@ -404,12 +404,12 @@ Public Class 计算结果
     End Sub
 
     Private Sub 打印_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 打印.Click
-        Dim 实例化 As New System.Drawing.Printing.PageSettings
+        Dim 页设置 As New System.Drawing.Printing.PageSettings
         ' The image printed later is whatever this key press leaves on the clipboard.
         SendKeys.SendWait("%{PRTSC}") '截屏并放到系统的剪切板
         PictureBox2.Image = Clipboard.GetImage '图片放到框
         Try
-            打印设置.PageSettings = 实例化
+            打印设置.PageSettings = 页设置
             Dim DialogResult As DialogResult
             DialogResult = 打印设置.ShowDialog()
             If DialogResult = Windows.Forms.DialogResult.Cancel Then Exit Sub
@@ -420,7 +420,7 @@ Public Class 计算结果
         Try
             ' Reuses the PageSettings object edited in the page setup dialog, so those choices
             ' reach the printout.
-            PrintDocument1.DefaultPageSettings = 实例化 '使用默认页设置
+            PrintDocument1.DefaultPageSettings = 页设置 '使用默认页设置
             Dim DialogResult As DialogResult
             DialogResult = PrintDialog1.ShowDialog()      '显示“打印”对话框
             If DialogResult = Windows.Forms.DialogResult.Cancel Then Exit Sub
