@@ -138,10 +138,9 @@ Partial Public Class 主界面
 
     Private Sub X向同1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles X向同1.Click
         Dim i As Integer
-        ' Style 1 shows OK and Cancel; a result of 2 means Cancel, which leaves every row
-        ' unchanged.
-        Select Case MsgBox("所有 X向 值  全部和第一个相同", 1, "提示")
-            Case 2
+        ' Cancel leaves every row unchanged.
+        Select Case MsgBox("所有 X向 值  全部和第一个相同", MsgBoxStyle.OKCancel, "提示")
+            Case MsgBoxResult.Cancel
                 Exit Sub
         End Select
         ' Row 0 is the source, so copying starts at row 1 and copies the text as typed.
@@ -152,8 +151,8 @@ Partial Public Class 主界面
 
     Private Sub Y向同1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Y向同1.Click
         Dim i As Integer
-        Select Case MsgBox("所有 Y向 值  全部和第一个相同", 1, "提示")
-            Case 2
+        Select Case MsgBox("所有 Y向 值  全部和第一个相同", MsgBoxStyle.OKCancel, "提示")
+            Case MsgBoxResult.Cancel
                 Exit Sub
         End Select
         For i = 1 To 坐标现个数.Text - 1
@@ -163,8 +162,8 @@ Partial Public Class 主界面
 
     Private Sub Z向同1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Z向同1.Click
         Dim i As Integer
-        Select Case MsgBox("所有 Z向 值  全部和第一个相同", 1, "提示")
-            Case 2
+        Select Case MsgBox("所有 Z向 值  全部和第一个相同", MsgBoxStyle.OKCancel, "提示")
+            Case MsgBoxResult.Cancel
                 Exit Sub
         End Select
         For i = 1 To 坐标现个数.Text - 1

@@ -50,8 +50,7 @@ Public Class 智能计算
     ''' measured center and turned back by the angle; at 0 degrees they are the offsets themselves.
     ''' </summary>
     Private Sub 写入偏移(ByVal X As Double, ByVal Z As Double, ByVal 角度 As Double)
-        Dim PAI As Double = 4 * Math.Atan(1)
-        Dim 弧度 As Double = 角度 * PAI / 180
+        Dim 弧度 As Double = 角度 * Math.PI / 180
         Dim B As Double = X + 主界面.X轴补偿.Text
         Dim C As Double = Z + 主界面.对刀点补偿.Text
         Dim X偏移 As String = Format(B * Math.Cos(弧度) + C * Math.Sin(弧度), "###0.0000")

@@ -136,8 +136,6 @@ Public Class 计算结果
         Z0 = 主界面.Z偏移.Text
         X0 = 主界面.X偏移.Text
         Y = 主界面.坐标现个数.Text - 1 '原来和现在可以不一样
-        ' π from 4·atan(1).
-        Dim PAI As Double : PAI = 4 * Math.Atan(1)
         ' Any non-numeric field raises a conversion error here or below. That jumps to 出错, which
         ' shows the message and closes the form.
         ' With Z0 = 0, X0 / Z0 is ±infinity and Atan gives ±90°; with X0 = 0 too, A is 0.
@@ -146,7 +144,7 @@ Public Class 计算结果
         ' Z0's sign to rebuild points with negative Z0.
         Dim 符号 As Single = If(Z0 < 0, -1, 1)
 
-        角度 = Format(Math.Atan(A) * 180 / PAI, "###0.000000")
+        角度 = Format(Math.Atan(A) * 180 / Math.PI, "###0.000000")
         ' Signed radius. X0=30, Z0=40 gives 角度 36.869898 and Z 50. Z0=-40 gives -36.869898 and
         ' -50.
         Z = Format(Math.Sqrt(X0 * X0 + Z0 * Z0) * 符号, "###0.000000")
@@ -156,8 +154,8 @@ Public Class 计算结果
             ' they return X0 and Z0. With X0=30 and Z0=40, a 90° row gives B=-40 and C=30. B is
             ' added to the row's X and C to its Z. Y is not rotated and only takes the two Y
             ' compensations.
-            B = Format(Z * Math.Sin((角度 - 角text2(K).Text) * PAI / 180), "###0.0000000")
-            C = Format(Z * Math.Cos((角度 - 角text2(K).Text) * PAI / 180), "###0.0000000")
+            B = Format(Z * Math.Sin((角度 - 角text2(K).Text) * Math.PI / 180), "###0.0000000")
+            C = Format(Z * Math.Cos((角度 - 角text2(K).Text) * Math.PI / 180), "###0.0000000")
             轴X2(K).text = Format(轴X1(K).Text * 1 + B - 主界面.X轴补偿.Text, "###0.0000")
             轴Z2(K).Text = Format(轴Z1(K).Text * 1 + C - 主界面.对刀点补偿.Text, "###0.0000")
             轴Y2(K).Text = Format(主界面.Y轴补偿2.Text * 1 - 主界面.Y轴补偿1.Text + 轴Y1(K).Text, "###0.0000")
