@@ -9,8 +9,7 @@ Partial Public Class 主界面
         ' Any error during saving jumps to the end of the sub, which shows a message and closes file 1.
         On Error GoTo 有错误
         Dim a As Integer
-        Dim r As System.Windows.Forms.DialogResult = 保存工具.ShowDialog()
-        If r = Windows.Forms.DialogResult.Cancel Then
+        If 保存工具.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
             Exit Sub
         End If
         ' Output mode overwrites an existing file. File number 1 is shared with both read
@@ -83,7 +82,7 @@ Partial Public Class 主界面
         FileClose(1)
         ' Only the part after the last backslash is shown as the file name.
         Dim 解开文件名() As String = Split(保存工具.FileName, "\")
-        文件名.Text = (解开文件名(UBound(解开文件名)))
+        文件名.Text = 解开文件名(UBound(解开文件名))
         Exit Sub
 有错误:
         MsgBox("保存的文件有问题")
@@ -100,8 +99,7 @@ Partial Public Class 主界面
         打开工具.InitialDirectory = My.Application.Info.DirectoryPath & "\坐标数据"
 
         On Error GoTo 失效
-        Dim r As System.Windows.Forms.DialogResult = 打开工具.ShowDialog()
-        If r = Windows.Forms.DialogResult.Cancel Then
+        If 打开工具.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
             Exit Sub
         End If
 
@@ -310,8 +308,7 @@ Partial Public Class 主界面
         打开工具.InitialDirectory = My.Application.Info.DirectoryPath
 
         Dim a As Single
-        Dim r As System.Windows.Forms.DialogResult = 打开工具.ShowDialog()
-        If r = Windows.Forms.DialogResult.Cancel Then
+        If 打开工具.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
             Exit Sub
         End If
 
@@ -342,7 +339,7 @@ Partial Public Class 主界面
         For a = 0 To 9
             坐标G1(a).text = LineInput(1)
         Next
-        坐标数.Text = (LineInput(1))
+        坐标数.Text = LineInput(1)
         备注.Text = Replace(LineInput(1), "@+@", vbNewLine)
         FileClose(1)
         文件名.Text = 打开工具.SafeFileName

@@ -150,9 +150,6 @@ cuowu:
                 原Y轴补偿1 = Y轴补偿1.Text
                 原Y轴补偿2 = Y轴补偿2.Text
 
-                For i = 0 To 坐标现个数.Text - 1
-                Next i
-
                 '算式是文本样式，计算前先转换成算式才可计算值
                 Me.X偏移.Text = Eval(Me.X偏移.Text)
                 Me.Z偏移.Text = Eval(Me.Z偏移.Text)

@@ -28,7 +28,7 @@ Public Class 智能计算
         ElseIf sender Is 方法2计算 Then
             ' The workpiece lies against the pin on the side that the sign of its length tells: its
             ' center is the pin center plus half the pin diameter and half its length, both on that side.
-            写入偏移(CDbl(方法2X.Text) + Math.Sign(CDbl(方法2长.Text)) * 方法2销.Text / 2 + 方法2长.Text / 2, 方法2Z.Text, 0)
+            写入偏移(方法2X.Text + Math.Sign(CDbl(方法2长.Text)) * 方法2销.Text / 2 + 方法2长.Text / 2, 方法2Z.Text, 0)
             智能计算2X = 方法2X.Text
             智能计算2Z = 方法2Z.Text
             智能计算2长 = 方法2长.Text
@@ -53,8 +53,7 @@ Public Class 智能计算
         Dim 弧度 As Double = 角度 * Math.PI / 180
         Dim B As Double = X + 主界面.X轴补偿.Text
         Dim C As Double = Z + 主界面.对刀点补偿.Text
-        Dim X偏移 As String = Format(B * Math.Cos(弧度) + C * Math.Sin(弧度), "###0.0000")
+        主界面.X偏移.Text = Format(B * Math.Cos(弧度) + C * Math.Sin(弧度), "###0.0000")
         主界面.Z偏移.Text = Format(C * Math.Cos(弧度) - B * Math.Sin(弧度), "###0.0000")
-        主界面.X偏移.Text = X偏移
     End Sub
 End Class

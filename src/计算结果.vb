@@ -22,9 +22,7 @@ Public Class 计算结果
         保存工具.FileName = 临时文件名
         保存工具.Filter = "请选择保存目录|*"
         保存工具.InitialDirectory = My.Application.Info.DirectoryPath
-        Dim DialogResult As DialogResult
-        DialogResult = 保存工具.ShowDialog()
-        If DialogResult = Windows.Forms.DialogResult.Cancel Then
+        If 保存工具.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
             判断过程结束 = True
         Else
             临时文件名 = 保存工具.FileName
@@ -34,7 +32,6 @@ Public Class 计算结果
 
     Private Sub 计算结果_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim i As Integer = 0
-        Dim Y As Integer = 0
         ' Builds one row of controls per coordinate, stacked by index. The first column shows
         ' 1-based row numbers.
         For i = 0 To 主界面.坐标现个数.Text - 1 '现个数也是原来组数
@@ -139,7 +136,7 @@ Public Class 计算结果
         ' Any non-numeric field raises a conversion error here or below. That jumps to 出错, which
         ' shows the message and closes the form.
         ' With Z0 = 0, X0 / Z0 is ±infinity and Atan gives ±90°; with X0 = 0 too, A is 0.
-        A = If(X0 = 0, 0, Val(X0 / Z0))
+        A = If(X0 = 0, 0, X0 / Z0)
         ' Sign of Z0, -1 for negative Z0, else +1. Atan alone only covers ±90°, so the radius keeps
         ' Z0's sign to rebuild points with negative Z0.
         Dim 符号 As Single = If(Z0 < 0, -1, 1)
@@ -327,7 +324,6 @@ Public Class 计算结果
     End Sub
 
     Private Sub 保存变量_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 保存变量.Click
-        Dim 保存返回值 As DialogResult
         Dim 保存后变量() As String
         保存工具.FileName = DIY名.Text
         保存工具.Filter = "默认保存目录为【系统名】请手动创建|*"
@@ -335,8 +331,7 @@ Public Class 计算结果
         ' Any error here, such as a missing 系统名 folder, skips to the end, which shows a message
         ' and closes file 1.
         On Error GoTo 放弃保存系统
-        保存返回值 = 保存工具.ShowDialog()
-        If 保存返回值 = Windows.Forms.DialogResult.Cancel Then Exit Sub
+        If 保存工具.ShowDialog() = Windows.Forms.DialogResult.Cancel Then Exit Sub
         ' The template is eight lines in this fixed order. 打开变量 reads them back in the same order,
         ' so both lists must change together.
         FileOpen(1, 保存工具.FileName, OpenMode.Output)
@@ -362,13 +357,11 @@ Public Class 计算结果
     End Sub
 
     Private Sub 打开变量_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 打开变量.Click
-        Dim 打开返回值 As DialogResult
         打开工具.FileName = ""
         打开工具.Filter = "文件|*"
         打开工具.InitialDirectory = My.Application.Info.DirectoryPath & "\系统名"
         On Error GoTo 失效
-        打开返回值 = 打开工具.ShowDialog()
-        If 打开返回值 = Windows.Forms.DialogResult.Cancel Then Exit Sub
+        If 打开工具.ShowDialog() = Windows.Forms.DialogResult.Cancel Then Exit Sub
 
         On Error GoTo 放弃
 
@@ -408,9 +401,7 @@ Public Class 计算结果
         PictureBox2.Image = Clipboard.GetImage '图片放到框
         Try
             打印设置.PageSettings = 页设置
-            Dim DialogResult As DialogResult
-            DialogResult = 打印设置.ShowDialog()
-            If DialogResult = Windows.Forms.DialogResult.Cancel Then Exit Sub
+            If 打印设置.ShowDialog() = Windows.Forms.DialogResult.Cancel Then Exit Sub
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -419,9 +410,7 @@ Public Class 计算结果
             ' Reuses the PageSettings object edited in the page setup dialog, so those choices
             ' reach the printout.
             PrintDocument1.DefaultPageSettings = 页设置 '使用默认页设置
-            Dim DialogResult As DialogResult
-            DialogResult = PrintDialog1.ShowDialog()      '显示“打印”对话框
-            If DialogResult = Windows.Forms.DialogResult.Cancel Then Exit Sub
+            If PrintDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then Exit Sub      '显示“打印”对话框
             RemoveHandler PrintDocument1.PrintPage, AddressOf PrintGraphics
             AddHandler PrintDocument1.PrintPage, AddressOf PrintGraphics 'Show graphics on page
             PrintDocument1.Print()           '打印
